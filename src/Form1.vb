@@ -44,4 +44,108 @@ Public Class Form1
         MessageBox.Show(Me.Text & " " & My.Application.Info.Version.ToString(), "O programie")
     End Sub
 
+    ' The board's columns in tab page prz: a row's text boxes are named column & row number (n1 ... pl10).
+    Private ReadOnly kolumny() As String = {"n", "v", "c", "r", "ph", "pm", "o", "oh", "om", "t", "pl"}
+
+    ' The number of the checked radio button prefix & 1 ... prefix & 10 in panel, or 0 with the message box komunikat.
+    Private Function Pozycja(panel As Panel, prefix As String, komunikat As String) As Integer
+        For i = 1 To 10
+            If CType(panel.Controls(prefix & i), RadioButton).Checked Then Return i
+        Next
+        MessageBox.Show(komunikat)
+        Return 0
+    End Function
+
+    ' The minutes N of a delay "N min", or Nothing for any other delay.
+    Private Function Minuty(opoznienie As String) As String
+        If opoznienie.EndsWith(" min") AndAlso IsNumeric(opoznienie.Substring(0, opoznienie.Length - 4)) Then Return opoznienie.Substring(0, opoznienie.Length - 4)
+        Return Nothing
+    End Function
+
+    Private Function Opoznienie() As String
+        If oi.Checked Then Return opi.Text
+        If opm.Value > 0 Then Return opm.Value & " min"
+        Return ""
+    End Function
+
+    Private Sub om_CheckedChanged(sender As Object, e As EventArgs) Handles om.CheckedChanged, oi.CheckedChanged
+        opm.Enabled = om.Checked
+        opi.Enabled = oi.Checked
+    End Sub
+
+    Private Sub pocz_CheckedChanged(sender As Object, e As EventArgs) Handles pocz.CheckedChanged, kon.CheckedChanged
+        ph.Enabled = Not pocz.Checked
+        pm.Enabled = Not pocz.Checked
+        oh.Enabled = Not kon.Checked
+        omi.Enabled = Not kon.Checked
+    End Sub
+
+    Private Sub wysw_Click(sender As Object, e As EventArgs) Handles wysw.Click
+        Dim i = Pozycja(Panel1, "p", "Wybierz pozycję.")
+        If i = 0 Then Return
+        Dim wartosci() As String = {un.Text, pos.Text, cel.Text, ur.Text, ph.Text, pm.Text, Opoznienie(), oh.Text, omi.Text, tor.Text, peron.Text}
+        If pocz.Checked Then
+            wartosci(4) = phz.Text
+            wartosci(5) = pmz.Text
+        End If
+        If kon.Checked Then
+            wartosci(7) = ohz.Text
+            wartosci(8) = omz.Text
+        End If
+        For k = 0 To kolumny.Length - 1
+            prz.Controls(kolumny(k) & i).Text = wartosci(k)
+        Next
+    End Sub
+
+    Private Sub wop_Click(sender As Object, e As EventArgs) Handles wop.Click
+        Dim i = Pozycja(Panel1, "p", "Wybierz pozycję.")
+        If i > 0 Then prz.Controls("o" & i).Text = Opoznienie()
+    End Sub
+
+    Private Sub del_Click(sender As Object, e As EventArgs) Handles del.Click
+        Dim i = Pozycja(Panel1, "p", "Wybierz pozycję.")
+        If i = 0 Then Return
+        For Each kolumna In kolumny
+            prz.Controls(kolumna & i).Text = ""
+        Next
+    End Sub
+
+    Private Sub wyw_Click(sender As Object, e As EventArgs) Handles wyw.Click
+        Dim i = Pozycja(Panel1, "p", "Wybierz pozycję.")
+        If i = 0 Then Return
+        Dim pola() As Control = {un, pos, cel, ur, ph, pm, Nothing, oh, omi, tor, peron}
+        For k = 0 To kolumny.Length - 1
+            If pola(k) IsNot Nothing Then pola(k).Text = prz.Controls(kolumny(k) & i).Text
+        Next
+        pocz.Checked = (ph.Text = phz.Text)
+        If pocz.Checked Then
+            ph.Text = ""
+            pm.Text = ""
+        End If
+        kon.Checked = (oh.Text = ohz.Text)
+        If kon.Checked Then
+            oh.Text = ""
+            omi.Text = ""
+        End If
+        Dim d = prz.Controls("o" & i).Text
+        If d = "" OrElse Minuty(d) IsNot Nothing Then
+            om.Checked = True
+            opm.Value = If(d = "", 0, CDec(Minuty(d)))
+        Else
+            oi.Checked = True
+            opi.Text = d
+        End If
+    End Sub
+
+    Private Sub czysc_Click(sender As Object, e As EventArgs) Handles czysc.Click
+        For Each pole As Control In New Control() {ur, un, pos, cel, ph, pm, opi, oh, omi, tor, peron}
+            pole.Text = ""
+        Next
+        opm.Value = 0
+        om.Checked = True
+        pocz.Checked = False
+        kon.Checked = False
+        zero_rj.Checked = True
+    End Sub
+
 End Class
