@@ -148,4 +148,59 @@ Public Class Form1
         zero_rj.Checked = True
     End Sub
 
+    ' The full names of the kinds of train, shown in przew.
+    Private ReadOnly rodzaje As New Dictionary(Of String, String) From {
+        {"R", "Regio"}, {"IR", "InterRegio"}, {"Os.", "osobowy"}, {"Posp.", "pospieszny"}, {"Przysp.", "przyspieszony"},
+        {"TLK", "Twoje Linie Kolejowe"}, {"IC", "InterCity"}, {"Ex", "Express"}, {"EIC", "Express InterCity"}, {"EC", "EuroCity"},
+        {"EN", "EuroNight"}, {"EIP", "Express InterCity Premium"}, {"Dodatkowy", "dodatkowy"}, {"Nadzwyczajny", "nadzwyczajny"},
+        {"Kolonijny", "kolonijny"}, {"Turystyczny", "turystyczny"}, {"KD", "Kolei Dolnośląskich"}, {"KS", "Kolei Śląskich"},
+        {"KW", "Kolei Wielkopolskich"}, {"KM", "Kolei Mazowieckich"}, {"ŁKA", "Łódzkiej Kolei Aglomeracyjnej"},
+        {"KML", "Kolei Małopolskich"}, {"SKM", "Szybkiej Kolei Miejskiej"}}
+
+    ' The chosen train's fields, in the order of the board's columns.
+    Private Function PolaPociagu() As Control()
+        Return New Control() {g_n, g_p, g_cel, g_r, g_ph, g_pm, g_sp, g_oh, g_om, g_t, g_pe}
+    End Function
+
+    Private Sub g_wyb_Click(sender As Object, e As EventArgs) Handles g_wyb.Click
+        If pgr.Checked Then
+            For Each pole In PolaPociagu()
+                pole.Enabled = True
+            Next
+            g_potw.Enabled = True
+            Return
+        End If
+        Dim i = Pozycja(Panel4, "pg", "Wybierz pociąg.")
+        If i = 0 Then Return
+        Dim pola = PolaPociagu()
+        For k = 0 To kolumny.Length - 1
+            pola(k).Text = prz.Controls(kolumny(k) & i).Text
+        Next
+        GroupBox11.Enabled = True
+    End Sub
+
+    Private Sub g_potw_Click(sender As Object, e As EventArgs) Handles g_potw.Click
+        For Each pole In PolaPociagu()
+            pole.Enabled = False
+        Next
+        g_potw.Enabled = False
+        GroupBox11.Enabled = True
+    End Sub
+
+    Private Sub g_r_TextChanged(sender As Object, e As EventArgs) Handles g_r.TextChanged
+        przew.Text = If(rodzaje.ContainsKey(g_r.Text), rodzaje(g_r.Text), "")
+    End Sub
+
+    Private Sub g_clr_Click(sender As Object, e As EventArgs) Handles g_clr.Click
+        For Each pole In PolaPociagu()
+            pole.Text = ""
+            pole.Enabled = False
+        Next
+        przew.Text = ""
+        g_name.Text = ""
+        g_potw.Enabled = False
+        GroupBox11.Enabled = False
+        zero_gr.Checked = True
+    End Sub
+
 End Class

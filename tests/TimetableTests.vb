@@ -1,29 +1,9 @@
 Public Class TimetableTests
 
-    Private Shared Sub TypeTrain(f As pragotron.Form1)
-        f.ur.Text = "IC"
-        f.un.Text = "3510"
-        f.pos.Text = "Kraków Główny"
-        f.cel.Text = "Gdynia Główna"
-        f.ph.Text = "10"
-        f.pm.Text = "05"
-        f.opm.Value = 15
-        f.oh.Text = "10"
-        f.omi.Text = "12"
-        f.tor.Text = "4"
-        f.peron.Text = "2"
-        f.p3.Checked = True
-    End Sub
-
-    Friend Shared Function Row(f As pragotron.Form1, i As Integer) As String
-        Return String.Join("|", From k In {"n", "v", "c", "r", "ph", "pm", "o", "oh", "om", "t", "pl"} Select f.prz.Controls(k & i).Text)
-    End Function
-
     Private Shared Function Inputs(f As pragotron.Form1) As String
         Return String.Join("|", From c As Control In New Control() {f.un, f.pos, f.cel, f.ur, f.ph, f.pm, f.opm, f.opi, f.oh, f.omi, f.tor, f.peron} Select c.Text)
     End Function
 
-    Private Const Shown As String = "3510|Kraków Główny|Gdynia Główna|IC|10|05|15 min|10|12|4|2"
     Private Const Empty As String = "||||||||||"
 
     <Fact>
