@@ -203,4 +203,114 @@ Public Class Form1
         zero_gr.Checked = True
     End Sub
 
+    ' The head of every announcement: the parts whose fields are empty are left out.
+    Private Function Naglowek() As String
+        Dim tekst = "Pociąg"
+        If przew.Text <> "" Then tekst &= " " & przew.Text
+        If g_name.Text <> "" Then tekst &= " „" & g_name.Text & ChrW(&H201D)
+        If g_p.Text <> "" Then tekst &= " ze stacji " & g_p.Text
+        If g_cel.Text <> "" Then tekst &= " do stacji " & g_cel.Text
+        Return tekst
+    End Function
+
+    Private Sub g_gen_op_Click(sender As Object, e As EventArgs) Handles g_gen_op.Click
+        Dim wyjatkowo = If(g_wyj.Checked, " wyjątkowo", "")
+        Dim tekst As String
+        If g_prz.Checked Then
+            tekst = " przyjedzie" & wyjatkowo & " na tor "
+        ElseIf g_odj.Checked Then
+            tekst = " odjedzie" & wyjatkowo & " z toru "
+        ElseIf g_stop.Checked OrElse g_rdy.Checked Then
+            tekst = " stoi" & wyjatkowo & " na torze "
+        Else
+            MessageBox.Show("Zaznacz informację o pociągu.")
+            Return
+        End If
+        tekst = Naglowek() & tekst & g_t.Text & " przy peronie " & g_pe.Text & "."
+        If g_rdy.Checked Then tekst &= " Pociąg jest gotowy do odjazdu."
+        If g_end.Checked Then
+            tekst &= " Pociąg kończy bieg."
+        ElseIf g_oh.Text <> "" AndAlso g_oh.Text <> ohz.Text Then
+            tekst &= " Planowy odjazd pociągu o godzinie " & g_oh.Text & ":" & g_om.Text & "."
+        End If
+        If g_pk.Checked Then tekst &= " Przesyłki konduktorskie przyjmuje kierownik pociągu w wagonie nr " & g_pkw.Text & "."
+        If g_wzp.Checked Then tekst &= " Wagony " & g_wzpn.Text & " zatrzymają się poza peronem."
+        If g_rez.Checked Then tekst &= " W pociągu obowiązuje rezerwacja miejsc."
+        If g_nzs.Checked Then tekst &= " Pociąg nie zatrzymuje się na wszystkich stacjach."
+        If g_wagnum.Checked Then
+            Dim wagony() As TextBox = {g_wag1k, g_wagon2k, g_wagrest, g_waglez, g_wagsyp}
+            Dim opisy() As Label = {Label78, Label79, Label80, Label81, Label82}
+            For k = 0 To wagony.Length - 1
+                If wagony(k).Text <> "" Then tekst &= " " & opisy(k).Text & " " & wagony(k).Text & "."
+            Next
+        End If
+        g_op.Text = tekst
+    End Sub
+
+    Private Sub g_clr_op_Click(sender As Object, e As EventArgs) Handles g_clr_op.Click
+        g_op.Clear()
+    End Sub
+
+    Private Sub g_op_gen_Click(sender As Object, e As EventArgs) Handles g_op_gen.Click
+        Dim planowy, czasownik As String
+        If g_op_prz.Checked Then
+            planowy = "planowy przyjazd o godzinie " & g_ph.Text & ":" & g_pm.Text
+            czasownik = "przyjedzie"
+        ElseIf g_op_odj.Checked Then
+            planowy = "planowy odjazd o godzinie " & g_oh.Text & ":" & g_om.Text
+            czasownik = "odjedzie"
+        Else
+            MessageBox.Show("Zaznacz, czy pociąg przyjeżdża, czy odjeżdża.")
+            Return
+        End If
+        Dim d = g_sp.Text
+        If d = "" Then
+            MessageBox.Show("Wybrany pociąg nie jest opóźniony.")
+            Return
+        End If
+        Dim tekst = Naglowek() & ", " & planowy & ", "
+        Dim n = Minuty(d)
+        If n IsNot Nothing Then
+            If g_op_zw.Checked Then
+                tekst &= "opóźnienie zwiększyło się i wynosi około " & n & " minut."
+            ElseIf g_op_zm.Checked Then
+                tekst &= "opóźnienie zmniejszyło się i wynosi około " & n & " minut."
+            Else
+                tekst &= czasownik & " z opóźnieniem około " & n & " minut."
+            End If
+            tekst &= " Opóźnienie może ulec zmianie."
+        Else
+            Select Case d
+                Case "Więcej niż 300 min"
+                    tekst &= czasownik & " z opóźnieniem ponad 300 minut. Opóźnienie może ulec zmianie."
+                Case "Nieokreślone"
+                    tekst &= "jest opóźniony. Czas opóźnienia jest nieokreślony."
+                Case "Odwołany"
+                    tekst &= "został odwołany."
+                Case "Zm. trasa"
+                    tekst &= "kursuje zmienioną trasą."
+                Case "Kom. zastępcza"
+                    tekst &= "został zastąpiony zastępczą komunikacją autobusową."
+                    If g_bus_st.Text <> "" Then
+                        Dim autobus = ""
+                        If g_irb.Checked Then
+                            autobus = " " & g_irb.Text
+                        ElseIf g_icb.Checked Then
+                            autobus = " " & g_icb.Text
+                        ElseIf g_inn.Checked Then
+                            autobus = " " & g_in_wiad.Text
+                        End If
+                        tekst &= " Autobus" & autobus & " odjedzie z " & g_bus_st.Text & "."
+                    End If
+                Case Else
+                    tekst &= czasownik & " z opóźnieniem: " & d & "."
+            End Select
+        End If
+        g_zap_op.Text = tekst & " Za utrudnienia przepraszamy."
+    End Sub
+
+    Private Sub g_op_clr_Click(sender As Object, e As EventArgs) Handles g_op_clr.Click
+        g_zap_op.Clear()
+    End Sub
+
 End Class
