@@ -58,8 +58,9 @@ Public Class Form1
 
     ' The minutes N of a delay "N min", or Nothing for any other delay.
     Private Function Minuty(opoznienie As String) As String
-        If opoznienie.EndsWith(" min") AndAlso IsNumeric(opoznienie.Substring(0, opoznienie.Length - 4)) Then Return opoznienie.Substring(0, opoznienie.Length - 4)
-        Return Nothing
+        If Not opoznienie.EndsWith(" min") Then Return Nothing
+        Dim n = opoznienie.Substring(0, opoznienie.Length - 4)
+        Return If(IsNumeric(n), n, Nothing)
     End Function
 
     Private Function Opoznienie() As String
@@ -128,9 +129,10 @@ Public Class Form1
             omi.Text = ""
         End If
         Dim d = prz.Controls("o" & i).Text
-        If d = "" OrElse Minuty(d) IsNot Nothing Then
+        Dim n = If(d = "", "0", Minuty(d))
+        If n IsNot Nothing Then
             om.Checked = True
-            opm.Value = If(d = "", 0, CDec(Minuty(d)))
+            opm.Value = CDec(n)
         Else
             oi.Checked = True
             opi.Text = d
