@@ -1,9 +1,10 @@
 Public Class AnnouncementTests
 
     Private Const Head As String = "Pociąg InterCity „Chrobry" & ChrW(&H201D) & " ze stacji Kraków Główny do stacji Gdynia Główna"
+    Private Const Sorry As String = " Za utrudnienia przepraszamy."
 
     ' The train of TypeTrain, chosen from the board and named, with the given inner tab shown.
-    Private Shared Function Chosen(tab As Func(Of pragotron.Form1, TabPage)) As pragotron.Form1
+    Private Shared Function NamedTrainOnTab(tab As Func(Of pragotron.Form1, TabPage)) As pragotron.Form1
         Dim f = ShownForm()
         ChooseFromBoard(f)
         f.g_name.Text = "Chrobry"
@@ -24,7 +25,7 @@ Public Class AnnouncementTests
 
     <Fact>
     Public Sub ArrivalAnnouncementIsWrittenAndCleared()
-        Using f = Chosen(Function(x) x.gtab1)
+        Using f = NamedTrainOnTab(Function(x) x.gtab1)
             f.g_prz.Checked = True
             Assert.Equal(Head & " przyjedzie na tor 4 przy peronie 2. Planowy odjazd pociągu o godzinie 10:12.", Arrivals(f))
             f.g_clr_op.PerformClick()
@@ -34,7 +35,7 @@ Public Class AnnouncementTests
 
     <Fact>
     Public Sub DelayAnnouncementIsWrittenAndCleared()
-        Using f = Chosen(Function(x) x.TabPage4)
+        Using f = NamedTrainOnTab(Function(x) x.TabPage4)
             f.g_op_prz.Checked = True
             f.g_op_gen.PerformClick()
             Assert.Equal(Head & ", planowy przyjazd o godzinie 10:05, przyjedzie z opóźnieniem około 15 minut. Opóźnienie może ulec zmianie. Za utrudnienia przepraszamy.", f.g_zap_op.Text)
@@ -45,7 +46,7 @@ Public Class AnnouncementTests
 
     <Fact>
     Public Sub HeadLeavesOutEmptyParts()
-        Using f = Chosen(Function(x) x.gtab1)
+        Using f = NamedTrainOnTab(Function(x) x.gtab1)
             f.g_prz.Checked = True
             f.g_r.Text = ""
             f.g_name.Text = ""
@@ -58,7 +59,7 @@ Public Class AnnouncementTests
 
     <Fact>
     Public Sub FourKindsOfInformationAndWyjatkowo()
-        Using f = Chosen(Function(x) x.gtab1)
+        Using f = NamedTrainOnTab(Function(x) x.gtab1)
             f.g_end.Checked = True
             For Each wyjatkowo In {False, True}
                 f.g_wyj.Checked = wyjatkowo
@@ -77,7 +78,7 @@ Public Class AnnouncementTests
 
     <Fact>
     Public Sub EndOfRunOrPlannedDeparture()
-        Using f = Chosen(Function(x) x.gtab1)
+        Using f = NamedTrainOnTab(Function(x) x.gtab1)
             f.g_odj.Checked = True
             Assert.EndsWith("peronie 2. Planowy odjazd pociągu o godzinie 10:12.", Arrivals(f))
             f.g_end.Checked = True
@@ -92,7 +93,7 @@ Public Class AnnouncementTests
 
     <Fact>
     Public Sub ExtrasAndWagonNumbers()
-        Using f = Chosen(Function(x) x.gtab1)
+        Using f = NamedTrainOnTab(Function(x) x.gtab1)
             f.g_odj.Checked = True
             f.g_end.Checked = True
             f.g_pk.Checked = True
@@ -114,10 +115,9 @@ Public Class AnnouncementTests
 
     <Fact>
     Public Sub EachKindOfDelay()
-        Using f = Chosen(Function(x) x.TabPage4)
+        Using f = NamedTrainOnTab(Function(x) x.TabPage4)
             f.g_op_odj.Checked = True
             Dim start = Head & ", planowy odjazd o godzinie 10:12, "
-            Const Sorry = " Za utrudnienia przepraszamy."
             Assert.Equal(start & "odjedzie z opóźnieniem około 20 minut. Opóźnienie może ulec zmianie." & Sorry, Delay(f, "20 min"))
             f.g_op_zw.Checked = True
             Assert.Equal(start & "opóźnienie zwiększyło się i wynosi około 20 minut. Opóźnienie może ulec zmianie." & Sorry, Delay(f, "20 min"))
@@ -133,10 +133,9 @@ Public Class AnnouncementTests
 
     <Fact>
     Public Sub ReplacementBusKinds()
-        Using f = Chosen(Function(x) x.TabPage4)
+        Using f = NamedTrainOnTab(Function(x) x.TabPage4)
             f.g_op_prz.Checked = True
             Dim start = Head & ", planowy przyjazd o godzinie 10:05, został zastąpiony zastępczą komunikacją autobusową."
-            Const Sorry = " Za utrudnienia przepraszamy."
             Assert.Equal(start & Sorry, Delay(f, "Kom. zastępcza"))
             f.g_bus_st.Text = "dworca autobusowego"
             f.g_in_wiad.Text = "Arriva"
@@ -150,7 +149,7 @@ Public Class AnnouncementTests
 
     <Fact>
     Public Sub MissingChoicesShowTheirMessagesAndLeaveTheText()
-        Using f = Chosen(Function(x) x.gtab1)
+        Using f = NamedTrainOnTab(Function(x) x.gtab1)
             f.g_op.Text = "poprzednia"
             Assert.Equal("|Zaznacz informację o pociągu.", CloseMessageBox(Sub() f.g_gen_op.PerformClick()))
             Assert.Equal("poprzednia", f.g_op.Text)
