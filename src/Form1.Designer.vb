@@ -8,6 +8,8 @@ Partial Class Form1
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
+                'Mono's NotifyIcon does not join the container, so the tray icon is disposed on its own.
+                prg.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

@@ -26,9 +26,12 @@ Public Class MenuTests
     Public Sub EndAndTrayCloseCloseTheFormAndItsComponents()
         For Each item As Func(Of pragotron.Form1, ToolStripMenuItem) In {Function(x As pragotron.Form1) x.koniec, Function(x As pragotron.Form1) x.close}
             Dim f = ShownForm()
+            Dim trayDisposed = False
+            AddHandler f.prg.Disposed, Sub() trayDisposed = True
             item(f).PerformClick()
             Assert.True(f.IsDisposed)
             Assert.False(f.czas.Enabled)
+            Assert.True(trayDisposed)
         Next
     End Sub
 
