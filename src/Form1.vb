@@ -130,7 +130,7 @@ Public Class Form1
         End If
         Dim d = prz.Controls("o" & i).Text
         Dim n = If(d = "", "0", Minuty(d))
-        If n IsNot Nothing Then
+        If n IsNot Nothing AndAlso CDec(n) >= opm.Minimum AndAlso CDec(n) <= opm.Maximum Then
             om.Checked = True
             opm.Value = CDec(n)
         Else

@@ -72,10 +72,11 @@ Public Class TimetableTests
     <Fact>
     Public Sub DelayTextCasesAndTheirRecall()
         Using f = ShownForm()
-            For Each delay In {"", "15 min", "Odwołany", "Więcej niż 300 min"}
+            For Each delay In {"", "15 min", "Odwołany", "Więcej niż 300 min", "320 min"}
                 TypeTrain(f)
                 Dim minutes = If(delay = "", "0", delay.Replace(" min", ""))
-                If IsNumeric(minutes) Then
+                Dim inMinutes = IsNumeric(minutes) AndAlso CDec(minutes) <= f.opm.Maximum
+                If inMinutes Then
                     f.opm.Value = CDec(minutes)
                 Else
                     f.oi.Checked = True
@@ -86,9 +87,9 @@ Public Class TimetableTests
                 f.czysc.PerformClick()
                 f.p3.Checked = True
                 f.wyw.PerformClick()
-                Assert.Equal(IsNumeric(minutes), f.om.Checked)
-                Assert.Equal(If(IsNumeric(minutes), minutes, "0"), f.opm.Value.ToString())
-                Assert.Equal(If(IsNumeric(minutes), "", delay), f.opi.Text)
+                Assert.Equal(inMinutes, f.om.Checked)
+                Assert.Equal(If(inMinutes, minutes, "0"), f.opm.Value.ToString())
+                Assert.Equal(If(inMinutes, "", delay), f.opi.Text)
                 f.czysc.PerformClick()
             Next
         End Using
