@@ -38,7 +38,7 @@ Public Class AnnouncementTests
         Using f = NamedTrainOnTab(Function(x) x.TabPage4)
             f.g_op_prz.Checked = True
             f.g_op_gen.PerformClick()
-            Assert.Equal(Head & ", planowy przyjazd o godzinie 10:05, przyjedzie z opóźnieniem około 15 minut. Opóźnienie może ulec zmianie. Za utrudnienia przepraszamy.", f.g_zap_op.Text)
+            Assert.Equal(Head & ", planowy przyjazd o godzinie 10:05, przyjedzie z opóźnieniem około 15 minut. Opóźnienie może ulec zmianie." & Sorry, f.g_zap_op.Text)
             f.g_op_clr.PerformClick()
             Assert.Equal("", f.g_zap_op.Text)
         End Using
