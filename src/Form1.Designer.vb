@@ -316,7 +316,7 @@ Partial Class Form1
     Friend WithEvents Label78 As System.Windows.Forms.Label
     Friend WithEvents g_nzs As System.Windows.Forms.CheckBox
     Friend WithEvents prg_lista As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents close As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents zamknij As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PokażPragotronToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UkryjPragotronToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents g_wzpn As System.Windows.Forms.TextBox

@@ -330,7 +330,7 @@ Partial Class Form1
         Me.prg = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.prg_lista = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.PokażPragotronToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.close = New System.Windows.Forms.ToolStripMenuItem()
+        Me.zamknij = New System.Windows.Forms.ToolStripMenuItem()
         Me.stacja = New System.Windows.Forms.Label()
         Me.Label61 = New System.Windows.Forms.Label()
         Me.un = New System.Windows.Forms.TextBox()
@@ -3638,7 +3638,7 @@ Partial Class Form1
         '
         'prg_lista
         '
-        Me.prg_lista.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PokażPragotronToolStripMenuItem, Me.close})
+        Me.prg_lista.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PokażPragotronToolStripMenuItem, Me.zamknij})
         Me.prg_lista.Name = "prg_lista"
         Me.prg_lista.Size = New System.Drawing.Size(162, 48)
         Me.prg_lista.Text = "Pragotron"
@@ -3649,11 +3649,11 @@ Partial Class Form1
         Me.PokażPragotronToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
         Me.PokażPragotronToolStripMenuItem.Text = "Pokaż Pragotron"
         '
-        'close
+        'zamknij
         '
-        Me.close.Name = "close"
-        Me.close.Size = New System.Drawing.Size(161, 22)
-        Me.close.Text = "Zamknij"
+        Me.zamknij.Name = "zamknij"
+        Me.zamknij.Size = New System.Drawing.Size(161, 22)
+        Me.zamknij.Text = "Zamknij"
         '
         'stacja
         '

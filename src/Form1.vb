@@ -28,7 +28,7 @@ Public Class Form1
         Me.Show()
     End Sub
 
-    Private Sub koniec_Click(sender As Object, e As EventArgs) Handles koniec.Click, close.Click
+    Private Sub koniec_Click(sender As Object, e As EventArgs) Handles koniec.Click, zamknij.Click
         MyBase.Close()
     End Sub
 

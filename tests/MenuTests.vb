@@ -24,7 +24,7 @@ Public Class MenuTests
 
     <Fact>
     Public Sub EndAndTrayCloseCloseTheFormAndItsComponents()
-        For Each item As Func(Of pragotron.Form1, ToolStripMenuItem) In {Function(x As pragotron.Form1) x.koniec, Function(x As pragotron.Form1) x.close}
+        For Each item As Func(Of pragotron.Form1, ToolStripMenuItem) In {Function(x As pragotron.Form1) x.koniec, Function(x As pragotron.Form1) x.zamknij}
             Dim f = ShownForm()
             Dim trayDisposed = False
             AddHandler f.prg.Disposed, Sub() trayDisposed = True
