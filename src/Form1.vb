@@ -29,7 +29,7 @@ Public Class Form1
     End Sub
 
     Private Sub koniec_Click(sender As Object, e As EventArgs) Handles koniec.Click, zamknij.Click
-        MyBase.Close()
+        Me.Close()
     End Sub
 
     Private Sub PomocToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PomocToolStripMenuItem1.Click
